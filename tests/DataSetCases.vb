@@ -1,7 +1,6 @@
 ' Test helper: one entry for each of the five typed datasets, reaching each through its own
 ' typed members, so that a theory can run the same check over all five.
 Public Class DataSetCase
-    Public Name As String
     Public TableName As String
     Public Create As Func(Of DataSet)
     Public Table As Func(Of DataSet, DataTable)
@@ -15,13 +14,9 @@ Public Class DataSetCase
     Public DataSetSchema As Func(Of XmlSchemaSet, XmlSchemaComplexType)
     Public TableSchema As Func(Of XmlSchemaSet, XmlSchemaComplexType)
 
-    Public Overrides Function ToString() As String
-        Return Name
-    End Function
-
     Public Shared ReadOnly All As New Dictionary(Of String, DataSetCase) From {
         {"qrysto", New DataSetCase With {
-            .Name = "qrysto", .TableName = "tblStock Query", .TextColumn = "ItemName",
+            .TableName = "tblStock Query", .TextColumn = "ItemName",
             .Create = Function() New qrysto(),
             .Table = Function(ds) CType(ds, qrysto).tblStock_Query,
             .AddSample = Function(ds) CType(ds, qrysto).tblStock_Query.AddtblStock_QueryRow("I-1", "Drinks", "Cola", "330 ml can", "50", "2", "48", 25.5D, 51D, "2026-12-01", True),
@@ -39,7 +34,7 @@ Public Class DataSetCase
             .DataSetSchema = Function(xs) qrysto.GetTypedDataSetSchema(xs),
             .TableSchema = Function(xs) qrysto.tblStock_QueryDataTable.GetTypedTableSchema(xs)}},
         {"Stock", New DataSetCase With {
-            .Name = "Stock", .TableName = "tblStock Query", .TextColumn = "ItemName",
+            .TableName = "tblStock Query", .TextColumn = "ItemName",
             .Create = Function() New Stock(),
             .Table = Function(ds) CType(ds, Stock).tblStock_Query,
             .AddSample = Function(ds) CType(ds, Stock).tblStock_Query.AddtblStock_QueryRow("I-1", "Drinks", "Cola", "330 ml can", "50", "2", "48", 25.5D, 51D, "2026-12-01", True),
@@ -57,7 +52,7 @@ Public Class DataSetCase
             .DataSetSchema = Function(xs) Stock.GetTypedDataSetSchema(xs),
             .TableSchema = Function(xs) Stock.tblStock_QueryDataTable.GetTypedTableSchema(xs)}},
         {"stockt", New DataSetCase With {
-            .Name = "stockt", .TableName = "tblStock Query1", .TextColumn = "Barcode",
+            .TableName = "tblStock Query1", .TextColumn = "Barcode",
             .Create = Function() New stockt(),
             .Table = Function(ds) CType(ds, stockt).tblStock_Query1,
             .AddSample = Function(ds) CType(ds, stockt).tblStock_Query1.AddtblStock_Query1Row("I-1", "4800016644290", "Drinks", "Cola", "330 ml can", "48", 25.5D, 51D, "2026-12-01", True),
@@ -75,7 +70,7 @@ Public Class DataSetCase
             .DataSetSchema = Function(xs) stockt.GetTypedDataSetSchema(xs),
             .TableSchema = Function(xs) stockt.tblStock_Query1DataTable.GetTypedTableSchema(xs)}},
         {"qryinv", New DataSetCase With {
-            .Name = "qryinv", .TableName = "tblInvoicess Query", .TextColumn = "Encoder",
+            .TableName = "tblInvoicess Query", .TextColumn = "Encoder",
             .Create = Function() New qryinv(),
             .Table = Function(ds) CType(ds, qryinv).tblInvoicess_Query,
             .AddSample = Function(ds) CType(ds, qryinv).tblInvoicess_Query.AddtblInvoicess_QueryRow("INV-1", "maria", "OR-1", "2026-12-01", "51.00", "100.00", "49.00"),
@@ -93,7 +88,7 @@ Public Class DataSetCase
             .DataSetSchema = Function(xs) qryinv.GetTypedDataSetSchema(xs),
             .TableSchema = Function(xs) qryinv.tblInvoicess_QueryDataTable.GetTypedTableSchema(xs)}},
         {"add", New DataSetCase With {
-            .Name = "add", .TableName = "tblAddOrder Query", .TextColumn = "ItemName",
+            .TableName = "tblAddOrder Query", .TextColumn = "ItemName",
             .Create = Function() New add(),
             .Table = Function(ds) CType(ds, add).tblAddOrder_Query,
             .AddSample = Function(ds) CType(ds, add).tblAddOrder_Query.AddtblAddOrder_QueryRow("maria", "OR-1", "2026-12-01", "Drinks", "Cola", "2", "25.50", 51D, "51.00", "100.00", "49.00"),
